@@ -1,0 +1,65 @@
+Imports Xunit
+
+Public Class NEquivalenteTests
+
+    ' Compound trapezoid: main channel L0 = 2, k0 = 1, lm = 1; a first-level berm each side with
+    ' L = 3, k = 1, ls = 1; bank height lm + ls1 = 2. The n of each piece differs, so the three
+    ' methods give three Ne.
+    Private Sub GenerarSeccion(forms As Global.Programa.My.MyProject.MyForms)
+        Dim f6 = forms.Form6
+        f6.cbox1.SelectedIndex = 0
+        Escribir(f6.txtL0, "2", f6.txtk0, "1", f6.txtlm, "1", f6.txtL1, "3", f6.txtk1, "1", f6.txtls1, "1",
+                 f6.txtL2, "3", f6.txtk2, "1", f6.txtls2, "1")
+        f6.bvisualizar.PerformClick()
+        f6.bvaloresn.PerformClick()
+        Dim f7 = forms.Form7
+        Escribir(f7.txtn0a, "0.02", f7.txtn0b, "0.02", f7.txtn0c, "0.015", f7.txtn1a, "0.03", f7.txtn1b, "0.035",
+                 f7.txtn2a, "0.03", f7.txtn2b, "0.035")
+        f7.bvaloresn.PerformClick()
+        f7.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ResultadosDaYnNeAPVEConCadaMetodo()
+        Dim forms = Formas()
+        forms.Form1.Show()
+        forms.Form1.bHortonEinstein.PerformClick()
+        Dim f6 = forms.Form6
+        GenerarSeccion(forms)
+
+        ' Without known slope and flow: the bankfull section, y = 2. A = 2 (1/2 + 1) + 2·2 + 2 (1/2
+        ' + 3) = 14 m²; P = 2√2 + 2 + 2 (√2 + 3) = 13.6569 m. Horton y Einstein: Ne = (Σ Pi ni^1.5
+        ' / P)^(2/3) = 0.028486. V = 0 and E = y.
+        f6.bresultados.PerformClick()
+        Cerca(2.0, f6.txtyn, 0.00005)
+        Cerca(14.0, f6.txtA, 0.00005)
+        Cerca(13.6569, f6.txtP, 0.00005)
+        Cerca(0.028486, f6.txtNe, 0.000001)
+        Cerca(0, f6.txtV, 0)
+        Cerca(2.0, f6.txtE, 0.00005)
+
+        ' Q = 10 m³/s, So = 0.001: yn solves Q = A R^(2/3) So^(1/2) / Ne(yn), worked out by
+        ' bisection on the same pieces. Mûhlhofer: Ne = (Σ Pi ni² / P)^(1/2); Lotter, with its 0.00001
+        ' guards: Ne = P R^(5/3) / Σ (Pi Ri^(5/3) / ni). The program climbs in steps of 0.00001 m and stops
+        ' within 0.002 m³/s of Q, so yn lies just below the root; V = Q / A, E = yn + V² / 2g.
+        f6.rbSI.Checked = True
+        Escribir(f6.txtQ, "10", f6.txtSo, "0.001")
+        Dim esperados = {
+            New With {.Boton = forms.Form1.bHortonEinstein, .Metodo = "Horton y Einstein", .yn = 1.6863, .Ne = 0.028379, .A = 10.334, .P = 12.7696, .V = 0.9677, .E = 1.734},
+            New With {.Boton = forms.Form1.bMuhlhofer, .Metodo = "Mûhlhofer", .yn = 1.69757, .Ne = 0.028921, .A = 10.4623, .P = 12.8015, .V = 0.9558, .E = 1.7441},
+            New With {.Boton = forms.Form1.bLotter, .Metodo = "Lotter", .yn = 1.35959, .Ne = 0.014582, .A = 6.7252, .P = 11.8455, .V = 1.4869, .E = 1.4723}}
+        For Each caso In esperados
+            caso.Boton.PerformClick()
+            f6.bresultados.PerformClick()
+            Assert.Equal(caso.Metodo, f6.lblN.Text)
+            Cerca(caso.yn, f6.txtyn, 0.0004)
+            Cerca(caso.Ne, f6.txtNe, 0.000004)
+            Cerca(caso.A, f6.txtA, 0.004)
+            Cerca(caso.P, f6.txtP, 0.001)
+            Cerca(caso.V, f6.txtV, 0.0005)
+            Cerca(caso.E, f6.txtE, 0.0005)
+        Next
+        CerrarTodo()
+    End Sub
+
+End Class
