@@ -73,4 +73,27 @@ Public Class ChaudhryBhallamudiTests
         CerrarTodo()
     End Sub
 
+    <Fact>
+    Public Sub GraficarMuestraLaCurvaCYLaLineaKaDesdeLm()
+        Dim forms = Simular("10")
+        forms.Form9.bgraficar2.PerformClick()
+        Dim f10 = forms.Form10
+        Assert.True(f10.Visible)
+        ' One point per depth from lm = 1 to 2 in steps of 0.02: 51 points. C rounded to three
+        ' decimals as Simular keeps it: 1.050 at lm, 1.318 at 1.02, 0.031 at 2; Ka = 0.662175
+        ' at every depth.
+        Dim c = f10.ChartCyB.Series("C").Points
+        Dim ka = f10.ChartCyB.Series("Ka").Points
+        Assert.Equal(51, c.Count)
+        Assert.Equal(51, ka.Count)
+        Assert.Equal({1.0, 1.05}, {c(0).X, c(0).Y})
+        Assert.Equal({1.02, 1.318}, {c(1).X, c(1).Y})
+        Assert.Equal({2.0, 0.031}, {c(50).X, c(50).Y})
+        Assert.All(ka, Sub(p) Assert.InRange(p.Y, 0.662174, 0.662176))
+        Assert.Equal(c.Select(Function(p) p.X), ka.Select(Function(p) p.X))
+        Cerca(0.6622, f10.txtKa, 0.00005)
+        Cerca(1.3178, f10.txtCmax, 0.00005)
+        CerrarTodo()
+    End Sub
+
 End Class
