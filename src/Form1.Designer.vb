@@ -26,6 +26,7 @@ Partial Class Form1
         Me.bHortonEinstein = New System.Windows.Forms.Button
         Me.bMuhlhofer = New System.Windows.Forms.Button
         Me.bLotter = New System.Windows.Forms.Button
+        Me.bBlalockSturm = New System.Windows.Forms.Button
         Me.bChaudhryBhallamudi = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -70,6 +71,16 @@ Partial Class Form1
         Me.bLotter.Text = "Lotter"
         Me.bLotter.UseVisualStyleBackColor = True
         '
+        'bBlalockSturm
+        '
+        Me.bBlalockSturm.Font = New System.Drawing.Font("Cambria", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bBlalockSturm.Location = New System.Drawing.Point(12, 138)
+        Me.bBlalockSturm.Name = "bBlalockSturm"
+        Me.bBlalockSturm.Size = New System.Drawing.Size(300, 32)
+        Me.bBlalockSturm.TabIndex = 4
+        Me.bBlalockSturm.Text = "Método de Blalock y Sturm"
+        Me.bBlalockSturm.UseVisualStyleBackColor = True
+        '
         'bChaudhryBhallamudi
         '
         Me.bChaudhryBhallamudi.Font = New System.Drawing.Font("Cambria", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -87,6 +98,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.Color.PowderBlue
         Me.ClientSize = New System.Drawing.Size(324, 220)
         Me.Controls.Add(Me.bChaudhryBhallamudi)
+        Me.Controls.Add(Me.bBlalockSturm)
         Me.Controls.Add(Me.GroupBox1)
         Me.MaximizeBox = False
         Me.Name = "Form1"
@@ -100,5 +112,6 @@ Partial Class Form1
     Friend WithEvents bHortonEinstein As System.Windows.Forms.Button
     Friend WithEvents bMuhlhofer As System.Windows.Forms.Button
     Friend WithEvents bLotter As System.Windows.Forms.Button
+    Friend WithEvents bBlalockSturm As System.Windows.Forms.Button
     Friend WithEvents bChaudhryBhallamudi As System.Windows.Forms.Button
 End Class

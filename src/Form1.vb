@@ -15,6 +15,10 @@ Public Class Form1
         Form6.Show()
     End Sub
 
+    Private Sub bBlalockSturm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bBlalockSturm.Click
+        Form2.Show()
+    End Sub
+
     Private Sub bChaudhryBhallamudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bChaudhryBhallamudi.Click
         Form8.Show()
     End Sub
