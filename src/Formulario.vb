@@ -61,7 +61,7 @@ Module Formulario
             Return (D ^ 2) * (0.43662 - theta + Math.Sin(theta) * (1 - Math.Cos(theta)))
         Else
             theta = Math.Acos(2 * y / D - 1)
-            Return (D ^ 2) * (0.82932 - theta / 4 + 0.5 * Math.Sin(2 * theta))
+            Return (D ^ 2) * (0.82932 - theta / 4 + 0.125 * Math.Sin(2 * theta))
         End If
     End Function
     Function Pherr(y, D) As Double

@@ -96,4 +96,27 @@ Public Class BlalockSturmTests
         CerrarTodo()
     End Sub
 
+    <Fact>
+    Public Sub GraficarNoCambiaLosTirantesDeEncontrar()
+        Dim forms = Simular("1", "1", "0", "0")
+        ' With ks on the berms their n comes from C, the constant in Form3's box.
+        Dim f2 = forms.Form2
+        f2.rbks1.Checked = True
+        f2.rbks2.Checked = True
+        Escribir(f2.txtn1, "0.05", f2.txtn2, "0.05")
+        f2.bvisualizar.PerformClick()
+        forms.Form3.bsimular.PerformClick()
+        Dim tirantes = Function()
+                           forms.Form3.bencontraryc.PerformClick()
+                           Dim f4 = forms.Form4
+                           Dim textos = {f4.txtyc1.Text, f4.txtyc2.Text, f4.txtyc3.Text, f4.txtyc4.Text, f4.txtIteraciones.Text}
+                           f4.Close()
+                           Return textos
+                       End Function
+        Dim antes = tirantes()
+        forms.Form3.bgraficar.PerformClick()
+        Assert.Equal(antes, tirantes())
+        CerrarTodo()
+    End Sub
+
 End Class

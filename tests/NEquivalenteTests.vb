@@ -62,4 +62,26 @@ Public Class NEquivalenteTests
         CerrarTodo()
     End Sub
 
+    <Fact>
+    Public Sub HerraduraLlenaMasAllaDeLaMitadPierdeSoloElSegmentoSeco()
+        Dim forms = Formas()
+        forms.Form1.Show()
+        forms.Form1.bHortonEinstein.PerformClick()
+        Dim f6 = forms.Form6
+        f6.cbox1.SelectedIndex = 2
+        Escribir(f6.txtk0, "2", f6.txtlm, "1.5")
+        f6.bvisualizar.PerformClick()
+        f6.bvaloresn.PerformClick()
+        Escribir(forms.Form7.txtNunico, "0.015")
+        forms.Form7.bvaloresn.PerformClick()
+        f6.bresultados.PerformClick()
+        ' Horseshoe D = 2 full to y = 1.5: the whole section, 0.82932 D², less the dry segment of
+        ' its top circle (radius D/2, half-angle θ = acos(2y/D − 1) = π/3), (D²/4)(θ − sinθ cosθ):
+        ' A = 3.31728 − 0.61418 = 2.7031. P = D (3.26703 − θ) = 4.4397; one piece, so Ne = n.
+        Cerca(2.7031, f6.txtA, 0.00005)
+        Cerca(4.4397, f6.txtP, 0.00005)
+        Cerca(0.015, f6.txtNe, 0.0000005)
+        CerrarTodo()
+    End Sub
+
 End Class
