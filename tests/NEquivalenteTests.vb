@@ -63,7 +63,7 @@ Public Class NEquivalenteTests
     End Sub
 
     <Fact>
-    Public Sub HerraduraLlenaMasAllaDeLaMitadPierdeSoloElSegmentoSeco()
+    Public Sub SeccionesHerraduraYCircularLlenas()
         Dim forms = Formas()
         forms.Form1.Show()
         forms.Form1.bHortonEinstein.PerformClick()
@@ -81,6 +81,15 @@ Public Class NEquivalenteTests
         Cerca(2.7031, f6.txtA, 0.00005)
         Cerca(4.4397, f6.txtP, 0.00005)
         Cerca(0.015, f6.txtNe, 0.0000005)
+
+        ' Circular, lm read as the radius R = 1 (D0 = 2 R), full to lm: a half circle, A = π R² / 2
+        ' = 1.5708 and P = π R = 3.1416.
+        f6.cbox1.SelectedIndex = 1
+        Escribir(f6.txtlm, "1")
+        f6.bvisualizar.PerformClick()
+        f6.bresultados.PerformClick()
+        Cerca(1.5708, f6.txtA, 0.00005)
+        Cerca(3.1416, f6.txtP, 0.00005)
         CerrarTodo()
     End Sub
 
