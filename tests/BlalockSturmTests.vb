@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class BlalockSturmTests
 
     ' Main channel L0 = 2, k0 = 1, lm = 1, n0 = 0.015, α0 = 1.1; first-level berms L = 5, k = 1,

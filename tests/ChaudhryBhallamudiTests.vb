@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class ChaudhryBhallamudiTests
 
     ' Compound trapezoid: main channel L0 = 2, k0 = 1, lm = 1, n0 = 0.015, β0 = 1.05; a berm each

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
-Imports Xunit
-
 Public Class InicioTests
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class NEquivalenteTests
 
     ' Compound trapezoid: main channel L0 = 2, k0 = 1, lm = 1; a first-level berm each side with
