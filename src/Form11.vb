@@ -83,6 +83,7 @@ Public Class Form11
 
         Dim i As Integer
         Dim TABLE(7, 44) As Double
+        Dim CondicionAnterior As Double
 
         Yc = lm
         ddd = 0 'Iterations
@@ -98,6 +99,7 @@ Public Class Form11
 
 
                 Condicion = 1.0#
+                CondicionAnterior = 0.0#
                 Do While Math.Abs(Condicion) >= Tol
 
                     ddd += 1
@@ -433,7 +435,8 @@ Public Class Form11
                     If TABLE(i, 0) < (lm + ls1 + ls3) Then
 
                         ' Residual of the compound critical-depth criterion at the trial depth.
-                        ' The row stops at the first depth where its magnitude falls below Tol.
+                        ' The row stops at the first depth where its magnitude falls below Tol,
+                        ' or where it changes sign because one step jumped over that band.
                         ' Each 0.00001 added to K * Ai keeps a dry subsection (Ai = 0, Ki = 0)
                         ' from dividing by zero, so its terms come out as zero.
                         Condicion = ((9.81 * TABLE(i, 6)) / (Q ^ 2.0#)) - _
@@ -446,12 +449,14 @@ Public Class Form11
                         'SPECIFIC
 
                         Yc = TABLE(i, 0)
+                        If Condicion * CondicionAnterior < 0.0# Then Exit Do
+                        CondicionAnterior = Condicion
 
                     Else
 
-                        ' Once the trial depth reaches the top, lm + ls1 + ls3, the search ends.
-                        ' Condicion = 0 closes the inner loop, and the clamped Yc plus 0.01 fails
-                        ' the outer test.
+                        ' Once the trial depth reaches the top, lm + ls1 + ls3, the search ends
+                        ' without a root. Condicion = 0 closes the inner loop, the row stores
+                        ' nothing, and the clamped Yc plus 0.01 fails the outer test.
                         Condicion = 0.0#
                         Yc = lm + ls1 + ls3
 
@@ -459,7 +464,9 @@ Public Class Form11
 
                 Loop
                 'MAIN DO
-                If i = 1 Then
+                If Yc >= (lm + ls1 + ls3) Then
+                    ' The row reached the top without a root, so its depth stays 0.
+                ElseIf i = 1 Then
                     yc2 = Yc
                 ElseIf i = 2 Then
                     yc3 = Yc

@@ -57,85 +57,85 @@ Public Class Form2
 
         'Canal central
         If Tipocanal = 0 Then
-            L0 = txtL0.Text
-            lm = txtlm.Text
-            alpha0 = txtalpha0.Text
-            k0 = txtk0.Text
+            Double.TryParse(txtL0.Text, L0)
+            Double.TryParse(txtlm.Text, lm)
+            Double.TryParse(txtalpha0.Text, alpha0)
+            Double.TryParse(txtk0.Text, k0)
             T0 = L0 + (2 * k0 * lm)
         ElseIf Tipocanal = 1 Then
-            lm = txtlm.Text
-            alpha0 = txtalpha0.Text
+            Double.TryParse(txtlm.Text, lm)
+            Double.TryParse(txtalpha0.Text, alpha0)
             D0 = 2 * lm
             T0 = Tcirc(lm, D0)
         ElseIf Tipocanal = 2 Then
-            lm = txtlm.Text
-            alpha0 = txtalpha0.Text
-            D0 = txtk0.Text
+            Double.TryParse(txtlm.Text, lm)
+            Double.TryParse(txtalpha0.Text, alpha0)
+            Double.TryParse(txtk0.Text, D0)
             T0 = Therr(lm, D0)
         End If
 
         'Parámetros canal central
         If rbks0.Checked = True Then
-            ks0 = txtn0.Text
+            Double.TryParse(txtn0.Text, ks0)
             n0 = 0
         ElseIf rbn0.Checked = True Then
-            n0 = txtn0.Text
+            Double.TryParse(txtn0.Text, n0)
             ks0 = 0
         End If
 
         'Berma izq primer nivel
-        L1 = txtL1.Text
-        ls1 = txtls1.Text
-        alpha1 = txtalpha1.Text
-        k1 = txtk1.Text
+        Double.TryParse(txtL1.Text, L1)
+        Double.TryParse(txtls1.Text, ls1)
+        Double.TryParse(txtalpha1.Text, alpha1)
+        Double.TryParse(txtk1.Text, k1)
         T1 = L1 + (k1 * ls1)
         If rbks1.Checked = True Then
-            ks1 = txtn1.Text
+            Double.TryParse(txtn1.Text, ks1)
             n1 = 0
         ElseIf rbn1.Checked = True Then
-            n1 = txtn1.Text
+            Double.TryParse(txtn1.Text, n1)
             ks1 = 0
         End If
 
         'Berma der primer nivel
-        L2 = txtL2.Text
-        ls2 = txtls2.Text
-        alpha2 = txtalpha2.Text
-        k2 = txtk2.Text
+        Double.TryParse(txtL2.Text, L2)
+        Double.TryParse(txtls2.Text, ls2)
+        Double.TryParse(txtalpha2.Text, alpha2)
+        Double.TryParse(txtk2.Text, k2)
         T2 = L2 + (k2 * ls2)
         If rbks2.Checked = True Then
-            ks2 = txtn2.Text
+            Double.TryParse(txtn2.Text, ks2)
             n2 = 0
         ElseIf rbn2.Checked = True Then
-            n2 = txtn2.Text
+            Double.TryParse(txtn2.Text, n2)
             ks2 = 0
         End If
 
         'Berma izq segundo nivel
-        L3 = txtL3.Text
-        ls3 = txtls3.Text
-        alpha3 = txtalpha3.Text
-        k3 = txtk3.Text
+        Double.TryParse(txtL3.Text, L3)
+        Double.TryParse(txtls3.Text, ls3)
+        Double.TryParse(txtalpha3.Text, alpha3)
+        Double.TryParse(txtk3.Text, k3)
         T3 = L3 + (k3 * ls3)
         If rbks3.Checked = True Then
-            ks3 = txtn3.Text
+            Double.TryParse(txtn3.Text, ks3)
             n3 = 0
         ElseIf rbn3.Checked = True Then
-            n3 = txtn3.Text
+            Double.TryParse(txtn3.Text, n3)
             ks3 = 0
         End If
 
         'Berma der segundo nivel
-        L4 = txtL4.Text
-        ls4 = txtls4.Text
-        alpha4 = txtalpha4.Text
-        k4 = txtk4.Text
+        Double.TryParse(txtL4.Text, L4)
+        Double.TryParse(txtls4.Text, ls4)
+        Double.TryParse(txtalpha4.Text, alpha4)
+        Double.TryParse(txtk4.Text, k4)
         T4 = L4 + (k4 * ls4)
         If rbks4.Checked = True Then
-            ks4 = txtn4.Text
+            Double.TryParse(txtn4.Text, ks4)
             n4 = 0
         ElseIf rbn4.Checked = True Then
-            n4 = txtn4.Text
+            Double.TryParse(txtn4.Text, n4)
             ks4 = 0
         End If
 

@@ -15,9 +15,10 @@ Public Class Form3
     End Sub
 
     Private Sub bsimular_Click(sender As Object, e As EventArgs) Handles bsimular.Click
-        ' Text is converted to numbers implicitly. Non-numeric text throws here, before the table
+        ' An empty or non-numeric flow reads as 0, which the check at the end reports. The other
+        ' boxes are converted implicitly, and non-numeric text there throws here, before the table
         ' is touched.
-        Q = txtQ.Text
+        Double.TryParse(txtQ.Text, Q)
         C = txtC.Text
         alphaN = txtalphaN.Text
         FBFmMax = 0

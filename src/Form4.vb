@@ -12,6 +12,7 @@ Public Class Form4
         yc6 = 0.0#
         yc7 = 0.0#
         Dim i As Integer
+        Dim FroudeAnterior As Double
         ' Declared inside the sub, so every cell starts at 0. Side-section columns that are never
         ' assigned stay 0, and the later "> 0" checks rely on that.
         Dim tabla(8, 38) As Double 'matriz
@@ -32,12 +33,13 @@ Public Class Form4
             i = i + 1
             ' Any value at least Tol away from 1 forces at least one pass of the inner search.
             Froude = 2.0#
+            FroudeAnterior = 0.0#
 
             Do While Math.Abs(Froude - 1.0#) >= Tol
                 ddd = ddd + 1
                 ' Each pass moves the trial depth 0.1*Tol = 0.00001 m above the last one (0.5
-                ' becomes 0.50001), so the search marches upward until |Froude - 1| < Tol, and ddd
-                ' counts every step.
+                ' becomes 0.50001), so the search marches upward until |Froude - 1| < Tol, or until
+                ' Froude crosses 1 between two steps, and ddd counts every step.
                 tabla(i, 0) = Yc + 0.1 * Tol 'calcula el tirante crítico
                 'ahora calcula las incognitas
                 If Tipocanal = 0 Then
@@ -434,16 +436,20 @@ Public Class Form4
                     ' before this line runs.
                     Froude = Math.Sqrt((Q ^ 2 / (19.62 * tabla(i, 23) ^ 3)) * (tabla(i, 24) * tabla(i, 38) / tabla(i, 23) - tabla(i, 37)))
                     Yc = tabla(i, 0)
+                    If (Froude - 1.0#) * FroudeAnterior < 0.0# Then Exit Do
+                    FroudeAnterior = Froude - 1.0#
                 Else
                     ' At or above lm+ls1+ls3 the search stops by forcing Froude to 1, and Yc is
-                    ' clamped to that depth.
+                    ' clamped to that depth; the row has no root and stores nothing.
                     Froude = 1.0#
                     Yc = lm + ls1 + ls3
                 End If
 
             Loop
             'GuardaResultados
-            If i = 1 Then
+            If Yc >= lm + ls1 + ls3 Then
+                ' The row reached the top without a root, so its depth stays 0.
+            ElseIf i = 1 Then
                 yc1 = Yc
             ElseIf i = 2 Then
                 yc2 = Yc

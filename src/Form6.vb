@@ -79,35 +79,35 @@ Public Class Form6
         picinicial.Visible = False
         'Declarando variables de lectura
         If Tipocanal = 0 Then
-            L0 = txtL0.Text
-            lm = txtlm.Text
-            k0 = txtk0.Text
+            Double.TryParse(txtL0.Text, L0)
+            Double.TryParse(txtlm.Text, lm)
+            Double.TryParse(txtk0.Text, k0)
         Else
             If Tipocanal = 1 Then
-                lm = txtlm.Text
+                Double.TryParse(txtlm.Text, lm)
                 D0 = 2 * lm
             Else
                 If Tipocanal = 2 Then
-                    lm = txtlm.Text
-                    D0 = txtk0.Text
+                    Double.TryParse(txtlm.Text, lm)
+                    Double.TryParse(txtk0.Text, D0)
                 End If
             End If
         End If
-        L1 = txtL1.Text
-        ls1 = txtls1.Text
-        k1 = txtk1.Text
+        Double.TryParse(txtL1.Text, L1)
+        Double.TryParse(txtls1.Text, ls1)
+        Double.TryParse(txtk1.Text, k1)
 
-        L2 = txtL2.Text
-        ls2 = txtls2.Text
-        k2 = txtk2.Text
+        Double.TryParse(txtL2.Text, L2)
+        Double.TryParse(txtls2.Text, ls2)
+        Double.TryParse(txtk2.Text, k2)
 
-        L3 = txtL3.Text
-        ls3 = txtls3.Text
-        k3 = txtk3.Text
+        Double.TryParse(txtL3.Text, L3)
+        Double.TryParse(txtls3.Text, ls3)
+        Double.TryParse(txtk3.Text, k3)
 
-        L4 = txtL4.Text
-        ls4 = txtls4.Text
-        k4 = txtk4.Text
+        Double.TryParse(txtL4.Text, L4)
+        Double.TryParse(txtls4.Text, ls4)
+        Double.TryParse(txtk4.Text, k4)
 
         'Mostrar secciones
         If Tipocanal = 0 Then
@@ -270,15 +270,15 @@ Public Class Form6
 
         yn = 0.0
         Tol = 0.0001
-        ' Qn starts at -1 so that with Q = 0 the loop condition still holds (|0 - (-1)| = 1) and
+        ' Qn starts at -1 so that with Q = 0 the loop condition still holds (-1 < 0 - 0.002) and
         ' the loop runs at least once.
         Qn = -1
 
         YMax = lm + ls1 + ls3 'profundidad maxima sin desbordamiento
 
         If rbSI.Checked Then
-            Q = txtQ.Text
-            So = txtSo.Text
+            Double.TryParse(txtQ.Text, Q)
+            Double.TryParse(txtSo.Text, So)
             yn = 0
         Else
             Q = 0
@@ -297,10 +297,10 @@ Public Class Form6
         ElseIf rbSI.Checked And Q = 0 Then
             MsgBox("Ingresar gasto", MsgBoxStyle.Critical)
         Else
-            ' Depth rises in steps of 0.00001 m until Qn is within 0.002 m3/s of Q, or yn reaches
-            ' 1.1 * YMax. For example, YMax = 3 m allows up to 330000 passes. Stopping above YMax
-            ' triggers the overflow message below.
-            Do While (Math.Abs(Q - Qn) >= 20 * Tol) And yn <> YMax And yn < YMax * 1.1
+            ' Depth rises in steps of 0.00001 m until Qn comes within 0.002 m3/s of Q or passes it,
+            ' or yn reaches 1.1 * YMax. For example, YMax = 3 m allows up to 330000 passes.
+            ' Stopping above YMax triggers the overflow message below.
+            Do While Qn < Q - 20 * Tol And yn <> YMax And yn < YMax * 1.1
 
                 yn = yn + 0.1 * Tol
 

@@ -1,25 +1,25 @@
 Imports Programa.Variables
 Public Class Form7
     ''' <summary>
-    ''' Each box's own value is kept when the single value is zero; any other number overwrites all
-    ''' eleven.
+    ''' Each box's own value is kept when the single value is zero or empty; any other number
+    ''' overwrites all eleven. An empty box reads as 0.
     ''' </summary>
     Private Sub bvaloresn_Click(sender As Object, e As EventArgs) Handles bvaloresn.Click
         'Variables para guardar los valores de rugosidad
-        n0a = txtn0a.Text
-        n0b = txtn0b.Text
-        n0c = txtn0c.Text
-        n1a = txtn1a.Text
-        n1b = txtn1b.Text
-        n2a = txtn2a.Text
-        n2b = txtn2b.Text
-        n3a = txtn3a.Text
-        n3b = txtn3b.Text
-        n4a = txtn4a.Text
-        n4b = txtn4b.Text
+        Double.TryParse(txtn0a.Text, n0a)
+        Double.TryParse(txtn0b.Text, n0b)
+        Double.TryParse(txtn0c.Text, n0c)
+        Double.TryParse(txtn1a.Text, n1a)
+        Double.TryParse(txtn1b.Text, n1b)
+        Double.TryParse(txtn2a.Text, n2a)
+        Double.TryParse(txtn2b.Text, n2b)
+        Double.TryParse(txtn3a.Text, n3a)
+        Double.TryParse(txtn3b.Text, n3b)
+        Double.TryParse(txtn4a.Text, n4a)
+        Double.TryParse(txtn4b.Text, n4b)
 
         'Verificar si el n único tiene valores, para igualar todos los ns
-        If txtNunico.Text <> 0 Then
+        If txtNunico.Text <> "" AndAlso txtNunico.Text <> 0 Then
             ' The If compares the text with 0 as a number, so non-numeric text in the single-value
             ' box raises an error.
             n0a = txtNunico.Text

@@ -15,9 +15,10 @@ Public Class Form9
         End If
     End Sub
     Private Sub bsimular2_Click(sender As Object, e As EventArgs) Handles bsimular2.Click
-        ' Each field is converted implicitly from its text using the current culture. A value that
+        ' Each field is converted from its text using the current culture. An empty or
+        ' non-numeric flow reads as 0, which the check at the end reports; any other value that
         ' cannot be converted fails here, before the table is cleared.
-        Q = txtQ.Text
+        Double.TryParse(txtQ.Text, Q)
         C = txtC.Text
         alphaN = txtalphaN.Text
         Divisiones = txtDivisiones.Text

@@ -1,8 +1,10 @@
 Public Class ChaudhryBhallamudiTests
 
     ' Compound trapezoid: main channel L0 = 2, k0 = 1, lm = 1, n0 = 0.015, β0 = 1.05; a berm each
-    ' side with L = 5, k = 1, ls = 1, n = 0.03. Am1 = (2 + 1)·1 = 3 m², T0 = 2 + 2·1 = 4 m.
-    Friend Shared Function Simular(Q As String) As Global.Programa.My.MyProject.MyForms
+    ' side with L = 5, k = 1, ls = 1, n = 0.03, and the second-level berm boxes left empty. Am1 =
+    ' (2 + 1)·1 = 3 m², T0 = 2 + 2·1 = 4 m. Scale s shrinks it as a model: lengths times s, n
+    ' times s^(1/6) and Q times s^(5/2), so depths found scale by s.
+    Friend Shared Function Simular(Q As Double, Optional s As Double = 1) As Global.Programa.My.MyProject.MyForms
         Dim forms = Formas()
         forms.Form1.Show()
         forms.Form1.bChaudhryBhallamudi.PerformClick()
@@ -11,19 +13,21 @@ Public Class ChaudhryBhallamudiTests
         f8.rbn0.Checked = True
         f8.rbn1.Checked = True
         f8.rbn2.Checked = True
-        Escribir(f8.txtL0, "2", f8.txtk0, "1", f8.txtlm, "1", f8.txtn0, "0.015", f8.txtbeta0, "1.05",
-                 f8.txtL1, "5", f8.txtk1, "1", f8.txtls1, "1", f8.txtn1, "0.03",
-                 f8.txtL2, "5", f8.txtk2, "1", f8.txtn2, "0.03")
+        Dim n = s ^ (1 / 6)
+        Escribir(f8.txtL0, 2 * s, f8.txtk0, "1", f8.txtlm, s, f8.txtn0, 0.015 * n, f8.txtbeta0, "1.05",
+                 f8.txtL1, 5 * s, f8.txtk1, "1", f8.txtls1, s, f8.txtn1, 0.03 * n,
+                 f8.txtL2, 5 * s, f8.txtk2, "1", f8.txtn2, 0.03 * n,
+                 f8.txtL3, "", f8.txtk3, "", f8.txtls3, "", f8.txtL4, "", f8.txtk4, "")
         f8.bvisualizar.PerformClick()
         f8.bresultados.PerformClick()
-        Escribir(forms.Form9.txtQ, Q)
+        Escribir(forms.Form9.txtQ, Q * s ^ 2.5)
         forms.Form9.bsimular2.PerformClick()
         Return forms
     End Function
 
     <Fact>
     Public Sub SimularDaElCriterioKaYCmaxYEncontrarDaElTiranteDelCauceConKaMayorQueUno()
-        Dim forms = Simular("6")
+        Dim forms = Simular(6)
         Dim f9 = forms.Form9
         ' Ka = g Am1³ / (Q² T0) = 9.81·27 / (36·4) = 1.8394.
         Cerca(1.8394, f9.txtKa, 0.00005)
@@ -50,12 +54,16 @@ Public Class ChaudhryBhallamudiTests
             Cerca(0, caja, 0)
         Next
         Assert.Equal("0", f11.txtIteraciones.Text)
+
+        ' An empty flow reads as 0 and gets the "Introduce un valor de Gasto" message.
+        Escribir(f9.txtQ, "")
+        Assert.Equal(1, Avisos(Sub() f9.bsimular2.PerformClick()))
         CerrarTodo()
     End Sub
 
     <Fact>
     Public Sub EncontrarDaLosTirantesDeLaSeccionCompuestaConKaMenorQueCmax()
-        Dim forms = Simular("10")
+        Dim forms = Simular(10)
         ' Ka = 9.81·27 / (100·4) = 0.6622 < 1 and < Cmax = 1.3178.
         Cerca(0.6622, forms.Form9.txtKa, 0.00005)
         forms.Form9.bencontraryc2.PerformClick()
@@ -63,17 +71,28 @@ Public Class ChaudhryBhallamudiTests
         ' No bisection (Ka < 1). g A / Q² − bracket = 0 has one root above lm, at y = 1.184721,
         ' where the residual rises 2.93 per metre; the march in steps of 0.000005 m from lm stops
         ' once |residual| < 0.0001, 0.0000341 m below it: (1.184721 − 0.0000341 − 1) / 0.000005
-        ' rounds up to 36938 passes. The next row starts 0.01 m higher and climbs to the top, 2 m:
-        ' (2 − 1.18469 − 0.01) / 0.000005 = 161062 passes more.
+        ' rounds up to 36938 passes. The next row starts 0.01 m higher and climbs to the top, 2 m,
+        ' with no root, so yc3 stays 0: (2 − 1.18469 − 0.01) / 0.000005 = 161062 passes more.
         Cerca(0, f11.txtyc1, 0)
         Cerca(1.1847, f11.txtyc2, 0.00005)
+        Cerca(0, f11.txtyc3, 0)
         Assert.InRange(CInt(f11.txtIteraciones.Text), 198000 - 2, 198000 + 2)
+        CerrarTodo()
+
+        ' The same at 1:10: the residual is 1000 times larger and one step changes it by 0.15, far
+        ' more than the band of 0.0002, so the row stops where the residual changes sign, on the
+        ' step past 0.1184721.
+        forms = Simular(10, 0.1)
+        forms.Form9.bencontraryc2.PerformClick()
+        f11 = forms.Form11
+        Cerca(0.11847, f11.txtyc2, 0.00005)
+        Cerca(0, f11.txtyc3, 0)
         CerrarTodo()
     End Sub
 
     <Fact>
     Public Sub GraficarMuestraLaCurvaCYLaLineaKaDesdeLm()
-        Dim forms = Simular("10")
+        Dim forms = Simular(10)
         forms.Form9.bgraficar2.PerformClick()
         Dim f10 = forms.Form10
         Assert.True(f10.Visible)

@@ -2,7 +2,8 @@
 
 ''' <summary>
 ''' What the tests share: the program's default form instances, figures typed in the invariant
-''' culture, and a check of a box's figure against the value worked out by hand.
+''' culture, a check of a box's figure against the value worked out by hand, and a count of the
+''' message boxes a click opens.
 ''' </summary>
 Module Ventanas
 
@@ -26,5 +27,24 @@ Module Ventanas
     Sub Cerca(esperado As Double, caja As TextBox, tolerancia As Double)
         Assert.InRange(CDbl(caja.Text), esperado - tolerancia, esperado + tolerancia)
     End Sub
+
+    ' A message box waits for a person, so each one the action opens is closed and counted.
+    Function Avisos(accion As Action) As Integer
+        Dim cerrados = 0
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                       cerrados += 1
+                                       f.Close()
+                                   Next
+                               End Sub
+        reloj.Start()
+        Try
+            accion()
+        Finally
+            reloj.Stop()
+        End Try
+        Return cerrados
+    End Function
 
 End Module
