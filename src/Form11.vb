@@ -21,10 +21,11 @@ Public Class Form11
             FCC = 1.0#
             If Tipocanal = 0.0# Then 'Trapezoidal Channel
 
-                ' Bisection on [0, lm] for A^3/T = beta0*Q^2/g. It stops on the residual, not on
-                ' the interval width, so Tol bounds the residual rather than the depth. FCC starts
-                ' at 1 so at least one pass runs.
-                Do While (Math.Abs(FCC) > Tol)
+                ' Bisection on [0, lm] for A^3/T = beta0*Q^2/g. It stops on the residual, so Tol
+                ' bounds the residual rather than the depth, or once the interval has closed on 0,
+                ' when 1 < Ka < beta0 puts the root above lm. FCC starts at 1 so at least one pass
+                ' runs.
+                Do While (Math.Abs(FCC) > Tol) And By > Ay
                     Cy = (Ay + By) / 2.0#
 
                     ' f(By) is recomputed each pass because By moves whenever the lower half is
@@ -44,7 +45,7 @@ Public Class Form11
 
             ElseIf Tipocanal = 1.0# Then 'Circular Channel
 
-                Do While (Math.Abs(FCC) > Tol)
+                Do While (Math.Abs(FCC) > Tol) And By > Ay
                     Cy = (Ay + By) / 2.0#
 
                     FBB = Acirc(By, D0) ^ 3.0# / Tcirc(By, D0) - beta0 * Q ^ 2.0# / 9.81
@@ -59,7 +60,7 @@ Public Class Form11
                     End If
                 Loop
             ElseIf Tipocanal = 2.0# Then 'Herradura
-                Do While (Math.Abs(FCC) > Tol)
+                Do While (Math.Abs(FCC) > Tol) And By > Ay
                     Cy = (Ay + By) / 2.0#
 
                     FBB = Aherr(By, D0) ^ 3.0# / Therr(By, D0) - beta0 * Q ^ 2.0# / 9.81
@@ -76,7 +77,8 @@ Public Class Form11
 
             End If
 
-            ' yc1 comes only from this bisection; when Ka <= 1 it stays 0.
+            ' yc1 comes only from this bisection; when Ka <= 1, or the interval closed on 0, it
+            ' is 0.
             Yccentral = Cy
             yc1 = Yccentral
         End If

@@ -59,6 +59,13 @@ Public Class ChaudhryBhallamudiTests
         Escribir(f9.txtQ, "")
         Assert.Equal(1, Avisos(Sub() f9.bsimular2.PerformClick()))
         CerrarTodo()
+
+        ' Q = 8: Ka = 9.81·27 / (64·4) = 1.0347 is above 1 but below β0, so A³/T at lm, 6.75, falls
+        ' short of β0 Q²/g = 6.8502. [0, lm] holds no root: the bisection closes on 0 and yc1 is 0.
+        forms = Simular(8)
+        forms.Form9.bencontraryc2.PerformClick()
+        Cerca(0, forms.Form11.txtyc1, 0)
+        CerrarTodo()
     End Sub
 
     <Fact>
