@@ -5,8 +5,9 @@ Public Class Form10
 
     Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim I As Integer
-        ' Plots only the last ggg indices; e.g. Divisiones=100, ggg=20 plots 81 to 100.
-        For I = Divisiones - ggg + 1 To Divisiones
+        ' Plots only the last PuntosGrafica indices; e.g. Divisiones=100, PuntosGrafica=20 plots
+        ' 81 to 100.
+        For I = Divisiones - PuntosGrafica + 1 To Divisiones
             ChartCyB.Series("C").Points.AddXY(Y(I), Cgrafica(I))
             ' Ka is repeated at each Y so it draws as a flat line.
             ChartCyB.Series("Ka").Points.AddXY(Y(I), Ka)

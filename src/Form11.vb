@@ -88,7 +88,7 @@ Public Class Form11
         Dim CondicionAnterior As Double
 
         Yc = lm
-        ddd = 0 'Iterations
+        Iteraciones = 0
         i = 0
 
         ' When Ka >= Cmax no compound depths are sought and yc2 to yc7 stay 0.
@@ -104,7 +104,7 @@ Public Class Form11
                 CondicionAnterior = 0.0#
                 Do While Math.Abs(Condicion) >= Tol
 
-                    ddd += 1
+                    Iteraciones += 1
                     ' Each pass raises the trial depth by 0.05 * Tol = 0.000005 m, because Yc is
                     ' set back to this value below. This is a marching search, so crossing 0.01 m
                     ' takes 2000 passes. On a row's first pass the depth is lm + 0.000005,
@@ -499,8 +499,8 @@ Public Class Form11
         txtyc5.Text = Format(yc5, "0.0000")
         txtyc6.Text = Format(yc6, "0.0000")
         txtyc7.Text = Format(yc7, "0.0000")
-        ' ddd counts inner passes over all rows, not roots found.
-        txtIteraciones.Text = ddd
+        ' Iteraciones counts inner passes over all rows, not roots found.
+        txtIteraciones.Text = Iteraciones
 
     End Sub
 End Class

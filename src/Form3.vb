@@ -569,17 +569,17 @@ Public Class Form3
         QL = QU1 / FBFmMax
         txtQU.Text = Format(QU, "0.0000")
         txtQL.Text = Format(QL, "0.0000")
-        ggg = 0
+        PuntosGrafica = 0
         ' Values are stored at row index i, not at a packed position. Rows with FB of 2 or more,
-        ' or NaN, leave the earlier contents at that index. ggg is a count of kept rows, not the
-        ' last filled index.
+        ' or NaN, leave the earlier contents at that index. PuntosGrafica is a count of kept rows,
+        ' not the last filled index.
         For i = 1 To Divisiones
             If Resultados(i, 39) < 2 Then
                 Y(i) = Format(Resultados(i, 0), "0.000")
                 Ee(i) = Format(Resultados(i, 26), "0.000")
                 FB(i) = Format(Resultados(i, 39), "0.000")
                 FBFm(i) = Format(Resultados(i, 40), "0.000")
-                ggg = ggg + 1
+                PuntosGrafica = PuntosGrafica + 1
             End If
         Next
         ' This check runs after the table is built. A zero flow still fills it, with FB and Fm

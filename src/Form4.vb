@@ -21,7 +21,7 @@ Public Class Form4
         ' Tol is both the convergence band on Froude and, times 0.1, the depth step.
         Tol = 0.0001
         ' Total inner steps over all depths, shown in txtIteraciones.
-        ddd = 0
+        Iteraciones = 0
         i = 0
 
 
@@ -36,10 +36,10 @@ Public Class Form4
             FroudeAnterior = 0.0#
 
             Do While Math.Abs(Froude - 1.0#) >= Tol
-                ddd = ddd + 1
+                Iteraciones = Iteraciones + 1
                 ' Each pass moves the trial depth 0.1*Tol = 0.00001 m above the last one (0.5
                 ' becomes 0.50001), so the search marches upward until |Froude - 1| < Tol, or until
-                ' Froude crosses 1 between two steps, and ddd counts every step.
+                ' Froude crosses 1 between two steps, and Iteraciones counts every step.
                 tabla(i, 0) = Yc + 0.1 * Tol 'calcula el tirante crítico
                 'ahora calcula las incognitas
                 If Tipocanal = 0 Then
@@ -478,7 +478,7 @@ Public Class Form4
         txtyc6.Text = Format(yc6, "0.0000")
         txtyc7.Text = Format(yc7, "0.0000")
         ' The Integer count is converted implicitly to text.
-        txtIteraciones.Text = ddd
+        txtIteraciones.Text = Iteraciones
 
 
     End Sub

@@ -3,8 +3,9 @@ Public Class Form5
  
 
     Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Plots only the last ggg divisions, e.g. Divisiones=20, ggg=5 gives C=16..20.
-        For C As Integer = Variables.Divisiones - Variables.ggg + 1 To Variables.Divisiones
+        ' Plots only the last PuntosGrafica divisions, e.g. Divisiones=20, PuntosGrafica=5 gives
+        ' C=16..20.
+        For C As Integer = Variables.Divisiones - Variables.PuntosGrafica + 1 To Variables.Divisiones
             ' Height is Y; series names must match those set in the designer.
             ChartByS.Series("FB").Points.AddXY(Variables.FB(C), Variables.Y(C))
             ChartByS.Series("FB/Fm").Points.AddXY(Variables.FBFm(C), Variables.Y(C))

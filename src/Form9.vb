@@ -675,16 +675,16 @@ Public Class Form9
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         '                            Seccion C-9 grafica
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        ggg = 0
-        ' Y and Cgrafica are filled at index a, not at ggg. The data therefore sit at the indices
-        ' of the depths at or above lm, a contiguous run ending at Divisiones, and ggg counts
-        ' them. Entries below that run are not cleared, and both arrays need at least Divisiones +
-        ' 1 entries. Format rounds the values to three decimals.
+        PuntosGrafica = 0
+        ' Y and Cgrafica are filled at index a, not at PuntosGrafica. The data therefore sit at the
+        ' indices of the depths at or above lm, a contiguous run ending at Divisiones, and
+        ' PuntosGrafica counts them. Entries below that run are not cleared, and both arrays need
+        ' at least Divisiones + 1 entries. Format rounds the values to three decimals.
         For a As Integer = 1 To Divisiones
             If Seccion1(a, 0) >= lm Then
                 Y(a) = Format(Seccion1(a, 0), "0.000")
                 Cgrafica(a) = Format(Seccion1(a, 45), "0.000")
-                ggg = ggg + 1
+                PuntosGrafica = PuntosGrafica + 1
             End If
         Next
         ' The check runs only after the full computation, so with Q = 0 the table and Ka already

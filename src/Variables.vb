@@ -55,7 +55,7 @@ Module Variables
     ''' These are Integer, unlike the Doubles around them; converting a Double into them rounds,
     ''' with halves going to even.
     ''' </summary>
-    Public ggg, ddd, Divisiones As Integer
+    Public PuntosGrafica, Iteraciones, Divisiones As Integer
     Public yc1, yc2, yc3, yc4, yc5, yc6, yc7 As Double
     Public Yc, T1, T2, T3, T4, T0 As Double
     Public Tipocanal As Double
