@@ -1,9 +1,5 @@
 Public Class Form10
     Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-    End Sub
-
-    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim I As Integer
         ' Plots only the last PuntosGrafica indices; e.g. Divisiones=100, PuntosGrafica=20 plots
         ' 81 to 100.
