@@ -52,17 +52,17 @@ Public Class Form4
                     End If
                 ElseIf Tipocanal = 1 Then
                     If tabla(i, 0) <= lm Then
-                        tabla(i, 1) = Acirc(tabla(i, 0), (D0))
+                        tabla(i, 1) = Acirc(tabla(i, 0), D0)
                     Else
                         ' Above lm the circular section grows as a rectangle of width D0.
-                        tabla(i, 1) = Acirc(lm, (D0)) + (D0) * (tabla(i, 0) - lm)
+                        tabla(i, 1) = Acirc(lm, D0) + D0 * (tabla(i, 0) - lm)
                     End If
                 ElseIf Tipocanal = 2 Then
                     If tabla(i, 0) <= lm Then
-                        tabla(i, 1) = Aherr(tabla(i, 0), (D0))
+                        tabla(i, 1) = Aherr(tabla(i, 0), D0)
                     Else
                         ' Above lm the horseshoe section grows with the top width it has at lm.
-                        tabla(i, 1) = Aherr(lm, (D0)) + Therr(lm, (D0)) * (tabla(i, 0) - lm)
+                        tabla(i, 1) = Aherr(lm, D0) + Therr(lm, D0) * (tabla(i, 0) - lm)
                     End If
                 End If
 
@@ -104,15 +104,15 @@ Public Class Form4
                     End If
                 ElseIf Tipocanal = 1 Then
                     If tabla(i, 0) < lm Then
-                        tabla(i, 7) = Rhcirc(tabla(i, 0), (D0))
+                        tabla(i, 7) = Rhcirc(tabla(i, 0), D0)
                     Else
-                        tabla(i, 7) = tabla(i, 1) / Pcirc(lm, (D0))
+                        tabla(i, 7) = tabla(i, 1) / Pcirc(lm, D0)
                     End If
                 ElseIf Tipocanal = 2 Then
                     If tabla(i, 0) < lm Then
-                        tabla(i, 7) = Rhherr(tabla(i, 0), (D0))
+                        tabla(i, 7) = Rhherr(tabla(i, 0), D0)
                     Else
-                        tabla(i, 7) = tabla(i, 1) / Pherr(lm, (D0))
+                        tabla(i, 7) = tabla(i, 1) / Pherr(lm, D0)
                     End If
                 End If
 
@@ -263,15 +263,15 @@ Public Class Form4
                     End If
                 ElseIf Tipocanal = 1 Then
                     If tabla(i, 0) <= lm Then
-                        tabla(i, 27) = Tcirc(tabla(i, 0), (D0))
+                        tabla(i, 27) = Tcirc(tabla(i, 0), D0)
                     Else
-                        tabla(i, 27) = (D0)
+                        tabla(i, 27) = D0
                     End If
                 ElseIf Tipocanal = 2 Then
                     If tabla(i, 0) <= lm Then
-                        tabla(i, 27) = Therr(tabla(i, 0), (D0))
+                        tabla(i, 27) = Therr(tabla(i, 0), D0)
                     Else
-                        tabla(i, 27) = Therr(lm, (D0))
+                        tabla(i, 27) = Therr(lm, D0)
                     End If
                 End If
 

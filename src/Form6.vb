@@ -388,25 +388,25 @@ Public Class Form6
                     End If
                 End If
                 If lm < yn And yn < lm + ls1 Then
-                    P1a = (yn - lm) * Math.Sqrt(1 + (k1) ^ 2)
+                    P1a = (yn - lm) * Math.Sqrt(1 + k1 ^ 2)
                     P1b = L1
                 ElseIf yn >= lm + ls1 Then
-                    P1a = ls1 * Math.Sqrt(1 + (k1) ^ 2)
+                    P1a = ls1 * Math.Sqrt(1 + k1 ^ 2)
                     P1b = L1
                 End If
                 If lm < yn And yn < lm + ls2 Then
-                    P2a = (yn - lm) * Math.Sqrt(1 + (k2) ^ 2)
+                    P2a = (yn - lm) * Math.Sqrt(1 + k2 ^ 2)
                     P2b = L2
                 ElseIf yn >= lm + ls2 Then
-                    P2a = ls2 * Math.Sqrt(1 + (k2) ^ 2)
+                    P2a = ls2 * Math.Sqrt(1 + k2 ^ 2)
                     P2b = L2
                 End If
                 If yn > lm + ls1 Then
-                    P3a = (yn - (lm + ls1)) * Math.Sqrt(1 + (k3) ^ 2)
+                    P3a = (yn - (lm + ls1)) * Math.Sqrt(1 + k3 ^ 2)
                     P3b = L3
                 End If
                 If yn > lm + ls2 Then
-                    P4a = (yn - (lm + ls2)) * Math.Sqrt(1 + (k4) ^ 2)
+                    P4a = (yn - (lm + ls2)) * Math.Sqrt(1 + k4 ^ 2)
                     P4b = L4
                 End If
 
@@ -420,7 +420,7 @@ Public Class Form6
                     ' 0.01 and 0.04 give ((0.001 + 0.008) / 2) ^ (2/3) ≈ 0.0272.
                     Ne = ((P0a * n0a ^ (3 / 2) + P0b * n0b ^ (3 / 2) + P0c * n0c ^ (3 / 2) + P1a * n1a ^ (3 / 2) + P1b * n1b ^ (3 / 2) + P2a * n2a ^ (3 / 2) + P2b * n2b ^ (3 / 2) + P3a * n3a ^ (3 / 2) + P3b * n3b ^ (3 / 2) + P4a * n4a ^ (3 / 2) + P4b * n4b ^ (3 / 2)) / Ptotal) ^ (2 / 3)
                 ElseIf TipoN = 1 Then
-                    Ne = ((P0a * n0a ^ (2) + P0b * n0b ^ (2) + P0c * n0c ^ (2) + P1a * n1a ^ (2) + P1b * n1b ^ (2) + P2a * n2a ^ (2) + P2b * n2b ^ (2) + P3a * n3a ^ (2) + P3b * n3b ^ (2) + P4a * n4a ^ (2) + P4b * n4b ^ (2)) / Ptotal) ^ (1 / 2)
+                    Ne = ((P0a * n0a ^ 2 + P0b * n0b ^ 2 + P0c * n0c ^ 2 + P1a * n1a ^ 2 + P1b * n1b ^ 2 + P2a * n2a ^ 2 + P2b * n2b ^ 2 + P3a * n3a ^ 2 + P3b * n3b ^ 2 + P4a * n4a ^ 2 + P4b * n4b ^ 2) / Ptotal) ^ (1 / 2)
                 ElseIf TipoN = 2 Then
                     ' The 0.00001 terms keep each division finite when a piece's perimeter or n is
                     ' zero; a piece with zero perimeter adds nothing to the sum.
